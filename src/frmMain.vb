@@ -75,6 +75,7 @@ Public Class frmMain
         ' Load the CarsonLot Collection
         _strPath = My.Settings.DataFile
         LoadCars()
+        lstCarsOnLot.Items.Clear()
         PopulateListBox()
     End Sub
 
@@ -204,18 +205,20 @@ Public Class frmMain
     ''' Goes through the collection to see if we are updating or adding a record
     ''' </summary>
     Private Sub SaveToList()
-        ' Update is reached only when no car in the collection already has the VIN in txtVIN.
-        For Each c As Car In _cars
-            ' Find the record by VIN
-            If txtVIN.Text = c.VIN Then
-                Exit Sub
-            End If
-        Next
-        ' Add a new record
+        ' The boxes are empty when no car is shown (after New, or once the last car is deleted).
+        Dim strVIN As String = txtVIN.Text
+        If strVIN = "" Then
+            Exit Sub
+        End If
+        ' Update replaces the car with the VIN in txtVIN, or adds a new record for a new VIN
         _cars.Update(txtMake.Text, txtModel.Text, txtYear.Text,
                      txtColor.Text, txtVIN.Text, txtMiles.Text,
                      txtBody.Text, txtTransmission.Text, txtProposed.Text,
                      txtActual.Text, txtCost.Text, picCar.ImageLocation, txtDescription.Text)
+        ' Reload the list so the row reads the new values, and keep the car selected
+        lstCarsOnLot.Items.Clear()
+        PopulateListBox()
+        lstCarsOnLot.SelectedIndex = _cars.Search(strVIN)
         _isDirty = False
     End Sub
 
@@ -266,9 +269,12 @@ Public Class frmMain
         _currentIndex = lstCarsOnLot.SelectedIndex
 
         ' The list reports -1 when nothing is selected, for example after RemoveAt or Items.Clear.
-        ' It is bumped to 0 so the first car's details are shown.
+        ' It is bumped to 0 so the first car's details are shown, when a car is left.
         If _currentIndex = -1 Then
             _currentIndex += 1
+            If _cars.Count = 0 Then
+                Exit Sub
+            End If
         End If
 
         ' Get the Car and Fill in the Text Boxes
@@ -291,6 +297,22 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
+    ''' A detail typed in edit mode is an unsaved change
+    ''' </summary>
+    Private Sub txtDetails_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMake.TextChanged, txtModel.TextChanged, txtYear.TextChanged, txtColor.TextChanged, txtVIN.TextChanged, txtMiles.TextChanged, txtBody.TextChanged, txtTransmission.TextChanged, txtProposed.TextChanged, txtActual.TextChanged, txtCost.TextChanged, txtDescription.TextChanged
+        If _isEditMode Then
+            _isDirty = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The collection raises Changed after Update and Delete, which leaves unsaved work
+    ''' </summary>
+    Private Sub _cars_Changed() Handles _cars.Changed
+        _isDirty = True
+    End Sub
+
+    ''' <summary>
     ''' Happens when the Delete Button is pressed and passes this information to the data layer
     ''' </summary>
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
@@ -299,14 +321,17 @@ Public Class frmMain
         _cars.Delete(txtVIN.Text)
         _isDirty = True
 
-        ' Each SelectedIndex assignment raises SelectedIndexChanged, which resets _currentIndex
-        ' from the list. Deleting row 0 ends with row 0 selected and _currentIndex at 0.
+        ' Each SelectedIndex assignment, and removing the selected row, raises SelectedIndexChanged,
+        ' which resets _currentIndex from the list. Deleting row 0 ends with the car that moves up
+        ' selected and _currentIndex at 0, or with the details cleared when no car is left.
         If _currentIndex = 0 Then
             lstCarsOnLot.Items.RemoveAt(_currentIndex)
             'Set the ListBox for the next item
-            lstCarsOnLot.SelectedIndex = _currentIndex + 1
-            _currentIndex -= 1
-            lstCarsOnLot.SelectedIndex = _currentIndex
+            If _cars.Count = 0 Then
+                ClearSelectedVehicle()
+            Else
+                lstCarsOnLot.SelectedIndex = _currentIndex
+            End If
         Else
             ' The previous row is selected before removal, so the selection never sits on the
             ' removed row. Deleting row 3 selects row 2, then removes row 3.
@@ -332,7 +357,7 @@ Public Class frmMain
                 End
             End If
             'Save the file receive the name
-            Dim strPicName As String = System.Windows.Forms.Application.StartupPath & "\" & dlg.SafeFileName
+            Dim strPicName As String = System.IO.Path.Combine(System.Windows.Forms.Application.StartupPath, dlg.SafeFileName)
             ' The image is copied next to the executable, and that copy is what gets loaded. An
             ' existing file with the same name is reused, not overwritten.
             If Not System.IO.File.Exists(strPicName) Then
@@ -350,10 +375,15 @@ Public Class frmMain
     ''' Happens when the Add button is pressed and launches the frmNew form
     ''' </summary>
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
+        ' The shown car is committed first, as the new car's row is selected below
+        If _isDirty Then
+            SaveToList()
+        End If
         Dim frmNew As New frmNew
         frmNew.CarCollection = _cars
         frmNew.ShowDialog()
         ' ShowDialog blocks until frmNew closes, so the new car is already in _cars here.
         _currentIndex = _cars.Count - 1 'The new car is added to the end of the list
+        lstCarsOnLot.SelectedIndex = _currentIndex
     End Sub
 End Class

@@ -30,6 +30,7 @@ Public Class frmNew
         _cars.Update(txtMake.Text, txtModel.Text, txtYear.Text, txtColor.Text, txtVIN.Text, txtMiles.Text, txtBody.Text,
                      txtTransmission.Text, txtProposed.Text, txtActual.Text, txtCost.Text, picCar.ImageLocation, txtDescription.Text)
 
+        frmMain.lstCarsOnLot.Items.Clear()
         For Each c As Car In _cars
             ' Each line reads like "2008 Ford Focus  -  $12000"; the list box shows it through
             ' ToString.
@@ -59,10 +60,11 @@ Public Class frmNew
                 Exit Sub
             End If
 
-            strFileName = Application.StartupPath & "\" & frmMain.dlgFile.SafeFileName
-            ' File.Copy without overwrite throws if a file of this name already sits beside the
-            ' program.
-            System.IO.File.Copy(frmMain.dlgFile.FileName, strFileName)
+            strFileName = System.IO.Path.Combine(Application.StartupPath, frmMain.dlgFile.SafeFileName)
+            ' An existing file with the same name beside the program is reused, not overwritten.
+            If Not System.IO.File.Exists(strFileName) Then
+                System.IO.File.Copy(frmMain.dlgFile.FileName, strFileName)
+            End If
             ' Load also sets ImageLocation, so the copy's path, not the picked one, is what Update
             ' later saves.
             picCar.Load(strFileName)

@@ -1,0 +1,131 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports RalvaRa
+Imports Xunit
+
+''' <summary>
+''' Drives the main form as the program starts it: the My.Forms default instance, with the stock
+''' file named by My.Settings.DataFile.
+''' </summary>
+Public Class FrmMainTests
+    Implements IDisposable
+    Private ReadOnly _path As String = CarCollectionTests.StockFile()
+    Private ReadOnly _main As frmMain
+
+    Public Sub New()
+        Global.RalvaRa.My.Settings.DataFile = _path
+        _main = Global.RalvaRa.My.MyProject.Forms.frmMain
+        _main.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _main.Close()
+    End Sub
+
+    Private Function Rows() As String()
+        Return _main.lstCarsOnLot.Items.Cast(Of Object).Select(Function(row) row.ToString()).ToArray()
+    End Function
+
+    Private Function SavedVINs() As String()
+        Return File.ReadAllLines(_path).Select(Function(line) line.Split(","c)(4)).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' Clicks Add in edit mode and, once frmNew is shown, fills it and clicks Add, or Cancel.
+    ''' </summary>
+    Private Sub AddThroughFrmNew(vin As String, Optional cancel As Boolean = False)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                Dim dlg As frmNew = Application.OpenForms.OfType(Of frmNew)().FirstOrDefault()
+                If dlg Is Nothing Then Return
+                timer.Stop()
+                If cancel Then
+                    dlg.btnCancel.PerformClick()
+                    Return
+                End If
+                dlg.txtMake.Text = "Kia" : dlg.txtModel.Text = "Rio" : dlg.txtYear.Text = "2015"
+                dlg.txtColor.Text = "White" : dlg.txtVIN.Text = vin : dlg.txtMiles.Text = "43000"
+                dlg.txtBody.Text = "Hatchback" : dlg.txtTransmission.Text = "Manual"
+                dlg.txtProposed.Text = "7000" : dlg.txtActual.Text = "6500" : dlg.txtCost.Text = "5000"
+                dlg.btnAdd.PerformClick()
+            End Sub
+        timer.Start()
+        _main.btnAdd.PerformClick()
+        timer.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub StartListsEachCarOnceAndShowsTheSelectedCar()
+        Assert.Equal({"2005 Ford Focus  -  $4500", "2010 Toyota Tacoma  -  $13900", "2012 Honda CR-V  -  $11250"}, Rows())
+        _main.lstCarsOnLot.SelectedIndex = 1
+        Assert.Equal({"Toyota", "VIN2", "121500", "$14500", "$13900", "$10200"},
+                     {_main.txtMake.Text, _main.txtVIN.Text, _main.txtMiles.Text, _main.txtProposed.Text, _main.txtActual.Text, _main.txtCost.Text})
+    End Sub
+
+    <Fact>
+    Public Sub AddListsTheNewCarOnceAndSelectsItAndCancelAddsNothing()
+        _main.EditModeMenuItem.PerformClick()
+        _main.lstCarsOnLot.SelectedIndex = 0
+        AddThroughFrmNew("VIN9")
+        Assert.Equal(4, Rows().Length)
+        Assert.Equal("2015 Kia Rio  -  $6500", Rows()(3))
+        Assert.Equal(3, _main.lstCarsOnLot.SelectedIndex)
+        Assert.Equal("VIN9", _main.txtVIN.Text)
+
+        AddThroughFrmNew("VIN8", cancel:=True)
+        Assert.Equal(4, Rows().Length)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteShowsTheCarLeftUntilTheStockIsEmpty()
+        _main.EditModeMenuItem.PerformClick()
+        _main.lstCarsOnLot.SelectedIndex = 0
+        For Each left As String() In {New String() {"VIN2", "VIN3"}, New String() {"VIN3"}, New String() {}}
+            _main.btnDelete.PerformClick()
+            _main.SaveToolStripMenuItem.PerformClick()
+            Assert.Equal(left, SavedVINs())
+            Assert.Equal(left.Length, Rows().Length)
+            Assert.Equal(If(left.Length = 0, -1, 0), _main.lstCarsOnLot.SelectedIndex)
+            Assert.Equal(If(left.Length = 0, "", left(0)), _main.txtVIN.Text)
+        Next
+        Assert.Null(_main.picCar.Image)
+    End Sub
+
+    <Fact>
+    Public Sub SaveCommitsTheShownCarOrAddsANewVIN()
+        _main.EditModeMenuItem.PerformClick()
+        _main.lstCarsOnLot.SelectedIndex = 0
+        _main.txtMiles.Text = "99000"
+        _main.txtActual.Text = "$4400"
+        _main.SaveToolStripMenuItem.PerformClick()
+        Assert.StartsWith("Ford,Focus,2005,Silver,VIN1,99000,Sedan,Automatic,5200,4400,", File.ReadAllLines(_path)(0))
+        Assert.Equal("2005 Ford Focus  -  $4400", Rows()(0))
+        Assert.Equal(0, _main.lstCarsOnLot.SelectedIndex)
+
+        _main.lstCarsOnLot.SelectedIndex = 1
+        _main.txtVIN.Text = "VIN7"
+        _main.SaveToolStripMenuItem.PerformClick()
+        Assert.Equal({"VIN1", "VIN2", "VIN3", "VIN7"}, SavedVINs())
+        Assert.Equal(3, _main.lstCarsOnLot.SelectedIndex)
+    End Sub
+
+    <Fact>
+    Public Sub SaveWithNoCarShownWritesTheStockUnchanged()
+        _main.EditModeMenuItem.PerformClick()
+        _main.txtMake.Text = "Typed"
+        _main.SaveToolStripMenuItem.PerformClick()
+        Assert.Equal(CarCollectionTests.Stock.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries), File.ReadAllLines(_path))
+    End Sub
+
+    <Fact>
+    Public Sub LeavingEditModeAfterAnEditAndAnAddWritesBoth()
+        _main.EditModeMenuItem.PerformClick()
+        _main.lstCarsOnLot.SelectedIndex = 0
+        _main.txtMiles.Text = "99000"
+        AddThroughFrmNew("VIN9")
+        _main.EditModeMenuItem.PerformClick()
+        Assert.Equal({"VIN1", "VIN2", "VIN3", "VIN9"}, SavedVINs())
+        Assert.Equal("99000", File.ReadAllLines(_path)(0).Split(","c)(5))
+    End Sub
+End Class
