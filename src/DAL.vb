@@ -9,18 +9,18 @@ Public Class DAL
         Dim CarList As New List(Of Car)
         'Declare a StreamReader
         Dim reader As New StreamReader(FilePath)
+        ' The parser reads a quoted field, as SaveFile writes it, whole: commas, quotes and line breaks included
+        Dim parser As New FileIO.TextFieldParser(reader)
+        parser.SetDelimiters(",")
+        parser.TrimWhiteSpace = False
         'Declared variables
         Dim line() As String
         Dim car As Car
-        Dim readDatafromFile As String
-        ' Any error while reading ends the loop, and the cars added so far are still returned.
+        ' A record that cannot be read ends the load with an error, so no shortened list is returned.
         Try
-            While reader.Peek <> -1
-                'It reads the line and enters it as a string into the record variable.
-                readDatafromFile = reader.ReadLine
-                ' Each line needs at least 13 comma-separated fields in the order below; a comma
-                ' inside a field shifts every later field.
-                line = readDatafromFile.Split(",")
+            While Not parser.EndOfData
+                ' Blank lines are skipped. Each record needs at least 13 fields in the order below.
+                line = parser.ReadFields()
                 car = New Car
                 car.Make = line(0)
                 car.Model = line(1)
@@ -38,7 +38,7 @@ Public Class DAL
                 CarList.Add(car)
             End While
         Catch ex As Exception
-            'It strikes the exception here.
+            Throw New FileLoadException("File Could Not Be Read", FilePath, ex)
         Finally
             reader.Close()
             reader.Dispose()
@@ -50,21 +50,21 @@ Public Class DAL
         Using writer As New StreamWriter(Path)
             For Each car As Car In Cars
                 Dim record As New Text.StringBuilder
-                record.Append(car.Make + ",")
-                record.Append(car.Model + ",")
-                record.Append(car.Year + ",")
-                record.Append(car.Color + ",")
-                record.Append(car.VIN + ",")
-                record.Append(car.Miles & ",")
-                record.Append(car.Body + ",")
-                record.Append(car.Transmission + ",")
-                record.Append(car.Proposed & ",")
-                record.Append(car.Actual & ",")
-                record.Append(car.Cost & ",")
-                record.Append(car.ImagePath + ",")
+                record.Append(CsvField(car.Make) + ",")
+                record.Append(CsvField(car.Model) + ",")
+                record.Append(CsvField(car.Year) + ",")
+                record.Append(CsvField(car.Color) + ",")
+                record.Append(CsvField(car.VIN) + ",")
+                record.Append(CsvField(car.Miles) & ",")
+                record.Append(CsvField(car.Body) + ",")
+                record.Append(CsvField(car.Transmission) + ",")
+                record.Append(CsvField(car.Proposed) & ",")
+                record.Append(CsvField(car.Actual) & ",")
+                record.Append(CsvField(car.Cost) & ",")
+                record.Append(CsvField(car.ImagePath) + ",")
                 ' Description also ends with a comma, so each saved line splits into 14 fields,
                 ' and reading uses only the first 13.
-                record.Append(car.Description + ",")
+                record.Append(CsvField(car.Description) + ",")
                 writer.WriteLine(record.ToString)
             Next
             writer.Flush()
@@ -73,5 +73,15 @@ Public Class DAL
 
         ' True is returned whenever writing completes; a failed write throws instead.
         Return True
+    End Function
+
+    ''' <summary>
+    ''' Quotes a field that holds a comma, a quote or a line break, doubling its quotes, so it reads back whole
+    ''' </summary>
+    Private Function CsvField(ByVal value As String) As String
+        If value IsNot Nothing AndAlso value.IndexOfAny({","c, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then
+            Return """" & value.Replace("""", """""") & """"
+        End If
+        Return value
     End Function
 End Class

@@ -32,6 +32,10 @@ Public Class frmMain
         If _isDirty Then
             SaveFile()
         End If
+        ' A failed save leaves the changes pending, and they are kept
+        If _isDirty Then
+            Exit Sub
+        End If
 
         OpenFile()
     End Sub
@@ -43,6 +47,10 @@ Public Class frmMain
         ' Save first
         If _isDirty Then
             SaveFile()
+        End If
+        ' A failed save leaves the changes pending, and they are kept
+        If _isDirty Then
+            Exit Sub
         End If
 
         ' Create the new file and clear the form
@@ -57,6 +65,10 @@ Public Class frmMain
         ' Save before exit
         If _isDirty Then
             SaveFile()
+        End If
+        ' A failed save leaves the changes pending, and the program open
+        If _isDirty Then
+            Exit Sub
         End If
 
         Application.Exit()
@@ -172,8 +184,14 @@ Public Class frmMain
         _cars.Clear()
         ' Reload the list
         PopulateListBox()
-        ' The emptied collection is written to the path the user picks.
+        ' The emptied collection is written to the path the user picks. Cancel keeps the old path,
+        ' and the stock of the open file is shown again.
+        Dim strOldPath As String = _strPath
         SaveAs()
+        If _strPath = strOldPath Then
+            LoadCars()
+            PopulateListBox()
+        End If
     End Sub
 
     ''' <summary>
@@ -197,6 +215,10 @@ Public Class frmMain
             SaveToList()
         End If
         If Not _cars.Save(_strPath) Then
+            ' Nothing was written, so the changes stay pending
+            MessageBox.Show("The file could not be saved: " & _strPath, "Save")
+            _isDirty = True
+            Exit Sub
         End If
         _isDirty = False
     End Sub
@@ -245,9 +267,9 @@ Public Class frmMain
                 .FileName = _strPath
                 .Filter = "Comma Separated File|*.csv"
             End With
-            ' Cancel calls End here too, so the file is not written.
+            ' Cancel leaves the path as it was, and the file is not written.
             If dlg.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
-                End
+                Exit Sub
             End If
             _strPath = dlg.FileName
             Global.RalvaRa.My.Settings.DataFile = dlg.FileName
@@ -352,9 +374,9 @@ Public Class frmMain
                 .Filter = "JPEG|*.jpg|GIF|*.gif"
                 .RestoreDirectory = True
             End With
-            ' Cancel calls End, which stops the program at once without any save.
+            ' Cancel keeps the picture as it was.
             If dlgFile.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
-                End
+                Exit Sub
             End If
             'Save the file receive the name
             Dim strPicName As String = System.IO.Path.Combine(System.Windows.Forms.Application.StartupPath, dlg.SafeFileName)

@@ -43,7 +43,12 @@ Public Class CarCollection
 
     Public Function Save(ByVal FileName As String) As Boolean
         Dim DAL As New DAL
-        Return DAL.SaveFile(FileName, Me)
+        ' False when the file cannot be written, for example when it is locked or read-only
+        Try
+            Return DAL.SaveFile(FileName, Me)
+        Catch ex As Exception When TypeOf ex Is System.IO.IOException OrElse TypeOf ex Is UnauthorizedAccessException
+            Return False
+        End Try
 
     End Function
 

@@ -33,19 +33,26 @@ Public Class CarCollectionTests
         Assert.Equal({"Kia", "Rio", "2015", "White", "VIN9", "Hatchback", "Manual", "rio.jpg", "Spare key"},
                      {car.Make, car.Model, car.Year, car.Color, car.VIN, car.Body, car.Transmission, car.ImagePath, car.Description})
         Assert.Equal({43000D, 7000D, 6500D, 5000D}, {CDec(car.Miles), car.Proposed, car.Actual, car.Cost})
+
+        ' A field with a comma, a quote or a line break is written in quotes and read back whole
+        Dim description As String = "Spare key, ""as is""" & vbCrLf & "No rust"
+        cars.Update("Kia", "Rio, LX", "2015", "White", "VIN9", "43000", "Hatchback", "Manual", "7000", "6500", "5000", "rio.jpg", description)
+        cars.Save(path)
+        car = Assert.Single(New DAL().GetCars(path))
+        Assert.Equal({"Rio, LX", "rio.jpg", description}, {car.Model, car.ImagePath, car.Description})
     End Sub
 
     <Fact>
-    Public Sub LoadReplacesAndReadingStopsAtAMalformedLine()
+    Public Sub LoadReplacesSkipsBlankLinesAndRefusesAMalformedLine()
         Dim cars As New CarCollection
         cars.Load(StockFile())
         cars.Load(StockFile())
         Assert.Equal(3, cars.Count)
 
         Dim lines() As String = Stock.Split({vbLf}, StringSplitOptions.None)
-        cars.Load(StockFile(lines(0) & vbLf & "Ford,Focus,2005" & vbLf & lines(2)))
-        Assert.Equal(1, cars.Count)
-        Assert.Equal("VIN1", cars.GetCar(0).VIN)
+        cars.Load(StockFile(lines(0) & vbLf & vbLf & lines(2)))
+        Assert.Equal({"VIN1", "VIN3"}, {cars.GetCar(0).VIN, cars.GetCar(1).VIN})
+        Assert.Throws(Of FileLoadException)(Sub() cars.Load(StockFile(lines(0) & vbLf & "Ford,Focus,2005" & vbLf & lines(2))))
 
         Assert.Throws(Of FileLoadException)(Sub() cars.Load(System.IO.Path.Combine(System.IO.Path.GetTempPath(), "no-such-stock.csv")))
     End Sub

@@ -10,7 +10,7 @@ Imports Xunit
 Public Class FrmMainTests
     Implements IDisposable
     Private ReadOnly _path As String = CarCollectionTests.StockFile()
-    Private ReadOnly _main As frmMain
+    Private _main As frmMain
 
     Public Sub New()
         Global.RalvaRa.My.Settings.DataFile = _path
@@ -26,14 +26,28 @@ Public Class FrmMainTests
         Return _main.lstCarsOnLot.Items.Cast(Of Object).Select(Function(row) row.ToString()).ToArray()
     End Function
 
+    ''' <summary>
+    ''' Enters edit mode, shows the first car and types 99000 as its Miles.
+    ''' </summary>
+    Private Sub EditTheFirstCarsMiles()
+        _main.EditModeMenuItem.PerformClick()
+        _main.lstCarsOnLot.SelectedIndex = 0
+        _main.txtMiles.Text = "99000"
+    End Sub
+
+    Private Function SavedMiles() As String
+        Return File.ReadAllLines(_path)(0).Split(","c)(5)
+    End Function
+
     Private Function SavedVINs() As String()
         Return File.ReadAllLines(_path).Select(Function(line) line.Split(","c)(4)).ToArray()
     End Function
 
     ''' <summary>
-    ''' Clicks Add in edit mode and, once frmNew is shown, fills it and clicks Add, or Cancel.
+    ''' Clicks Add in edit mode and, once frmNew is shown, fills it, browses for the picture if one is
+    ''' given, and clicks Add, or Cancel.
     ''' </summary>
-    Private Sub AddThroughFrmNew(vin As String, Optional cancel As Boolean = False)
+    Private Sub AddThroughFrmNew(vin As String, Optional cancel As Boolean = False, Optional picture As String = Nothing)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
@@ -48,12 +62,41 @@ Public Class FrmMainTests
                 dlg.txtColor.Text = "White" : dlg.txtVIN.Text = vin : dlg.txtMiles.Text = "43000"
                 dlg.txtBody.Text = "Hatchback" : dlg.txtTransmission.Text = "Manual"
                 dlg.txtProposed.Text = "7000" : dlg.txtActual.Text = "6500" : dlg.txtCost.Text = "5000"
+                If picture IsNot Nothing Then Answer(Sub() dlg.btnBrowse.PerformClick(), "Open", picture)
                 dlg.btnAdd.PerformClick()
             End Sub
         timer.Start()
         _main.btnAdd.PerformClick()
         timer.Dispose()
     End Sub
+
+    ''' <summary>
+    ''' Runs a click that opens a modal dialog and, once it is shown, types the file name, if one is
+    ''' given, and clicks the button with the given text. Returns the dialog's title.
+    ''' </summary>
+    Private Function Answer(click As Action, button As String, Optional fileName As String = Nothing) As String
+        Dim shown As String = Nothing
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                Dim dlg As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso Not TypeOf f Is frmNew)
+                If dlg Is Nothing Then Return
+                timer.Stop()
+                Dim controls As New List(Of Control)
+                Dim collect As Action(Of Control) = Sub(c)
+                                                        controls.Add(c)
+                                                        For Each child As Control In c.Controls : collect(child) : Next
+                                                    End Sub
+                collect(dlg)
+                shown = dlg.Text
+                If fileName IsNot Nothing Then controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+                controls.OfType(Of Button)().First(Function(b) b.Text = button).PerformClick()
+            End Sub
+        timer.Start()
+        click()
+        timer.Dispose()
+        Return shown
+    End Function
 
     <Fact>
     Public Sub StartListsEachCarOnceAndShowsTheSelectedCar()
@@ -94,9 +137,7 @@ Public Class FrmMainTests
 
     <Fact>
     Public Sub SaveCommitsTheShownCarOrAddsANewVIN()
-        _main.EditModeMenuItem.PerformClick()
-        _main.lstCarsOnLot.SelectedIndex = 0
-        _main.txtMiles.Text = "99000"
+        EditTheFirstCarsMiles()
         _main.txtActual.Text = "$4400"
         _main.SaveToolStripMenuItem.PerformClick()
         Assert.StartsWith("Ford,Focus,2005,Silver,VIN1,99000,Sedan,Automatic,5200,4400,", File.ReadAllLines(_path)(0))
@@ -120,12 +161,82 @@ Public Class FrmMainTests
 
     <Fact>
     Public Sub LeavingEditModeAfterAnEditAndAnAddWritesBoth()
-        _main.EditModeMenuItem.PerformClick()
-        _main.lstCarsOnLot.SelectedIndex = 0
-        _main.txtMiles.Text = "99000"
+        EditTheFirstCarsMiles()
         AddThroughFrmNew("VIN9")
         _main.EditModeMenuItem.PerformClick()
         Assert.Equal({"VIN1", "VIN2", "VIN3", "VIN9"}, SavedVINs())
-        Assert.Equal("99000", File.ReadAllLines(_path)(0).Split(","c)(5))
+        Assert.Equal("99000", SavedMiles())
+    End Sub
+
+    <Fact>
+    Public Sub StartWithNoFileChosenAsksForOneAndListsEachCarOnce()
+        _main.Close()
+        Global.RalvaRa.My.Settings.DataFile = ""
+        _main = Global.RalvaRa.My.MyProject.Forms.frmMain
+        Answer(Sub() _main.Show(), "Open", _path)
+        Assert.Equal(3, Rows().Length)
+        Assert.Equal(_path, Global.RalvaRa.My.Settings.DataFile)
+    End Sub
+
+    <Fact>
+    Public Sub NewSavesFirstThenWritesAnEmptyStockWhereChosenAndCancelKeepsTheStock()
+        EditTheFirstCarsMiles()
+        Answer(Sub() _main.NewToolStripMenuItem.PerformClick(), "Cancel")
+        Assert.Equal(3, Rows().Length)
+        Assert.Equal("99000", SavedMiles())
+
+        Dim newPath As String = _path & ".new.csv"
+        Answer(Sub() _main.NewToolStripMenuItem.PerformClick(), "Save", newPath)
+        Assert.Empty(Rows())
+        Assert.Equal("", File.ReadAllText(newPath))
+        Assert.Equal(newPath, Global.RalvaRa.My.Settings.DataFile)
+    End Sub
+
+    <Fact>
+    Public Sub SaveAsWritesTheChosenFileAndOpenListsAnother()
+        Dim copyPath As String = _path & ".copy.csv"
+        Answer(Sub() _main.SaveAsToolStripMenuItem.PerformClick(), "Save", copyPath)
+        Assert.Equal(File.ReadAllLines(_path), File.ReadAllLines(copyPath))
+        Assert.Equal(copyPath, Global.RalvaRa.My.Settings.DataFile)
+
+        Dim other As String = CarCollectionTests.StockFile(CarCollectionTests.Stock.Split({vbLf}, StringSplitOptions.None)(1))
+        Answer(Sub() _main.OpenToolStripMenuItem.PerformClick(), "Open", other)
+        Assert.Equal({"2010 Toyota Tacoma  -  $13900"}, Rows())
+    End Sub
+
+    <Fact>
+    Public Sub BrowseCopiesThePictureBesideTheProgramOnceAndCancelKeepsTheEdit()
+        Dim picture As String = Path.Combine(Path.GetTempPath(), "car" & Guid.NewGuid().ToString("N") & ".jpg")
+        Using bmp As New Drawing.Bitmap(4, 4)
+            bmp.Save(picture, Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Dim copy As String = Path.Combine(Application.StartupPath, Path.GetFileName(picture))
+        Try
+            EditTheFirstCarsMiles()
+            Answer(Sub() _main.btnBrowse.PerformClick(), "Cancel")
+            Assert.Equal("99000", _main.txtMiles.Text)
+
+            Answer(Sub() _main.btnBrowse.PerformClick(), "Open", picture)
+            AddThroughFrmNew("VIN9", picture:=picture)
+            _main.SaveToolStripMenuItem.PerformClick()
+            Dim saved As String()() = File.ReadAllLines(_path).Select(Function(line) line.Split(","c)).ToArray()
+            Assert.Equal({"99000", copy, "", copy}, {saved(0)(5), saved(0)(11), saved(1)(11), saved(3)(11)})
+        Finally
+            File.Delete(copy)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AFailedSaveIsShownAndKeepsTheChangesAndTheProgramOpen()
+        EditTheFirstCarsMiles()
+        File.Delete(_path)
+        Directory.CreateDirectory(_path)
+        Assert.Equal("Save", Answer(Sub() _main.SaveToolStripMenuItem.PerformClick(), "OK"))
+        Assert.Equal("Save", Answer(Sub() _main.ExitToolStripMenuItem.PerformClick(), "OK"))
+        Assert.True(_main.Visible)
+
+        Directory.Delete(_path)
+        _main.SaveToolStripMenuItem.PerformClick()
+        Assert.Equal("99000", SavedMiles())
     End Sub
 End Class
