@@ -114,10 +114,10 @@ Public Class CarCollection
     End Function
 
     ''' <summary>
-    ''' Returns the list index of the car whose VIN equals Name, or -1.
+    ''' Returns the list index of the car with this VIN, or -1.
     ''' </summary>
-    Public Function Search(ByVal Name) As Integer
-        Return IndexOf(Name)
+    Public Function Search(ByVal VIN) As Integer
+        Return IndexOf(VIN)
     End Function
 End Class
 End Namespace
