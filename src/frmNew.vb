@@ -46,7 +46,7 @@ Public Class frmNew
 
     End Sub
 
-    Private Sub btnBrowse_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
+    Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
         Dim strFileName As String
 
         Using frmMain.dlgFile
