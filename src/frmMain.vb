@@ -25,7 +25,7 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Saves the open file and then invokes a probe to get the desired path
+    ''' Saves the open file and then shows a dialog to get the desired path
     ''' </summary>
     Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
         ' Save first
@@ -118,7 +118,7 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Probes to get the desired path
+    ''' Shows a dialog to get the desired path
     ''' </summary>
     Private Sub OpenFile()
         ' Ask for the path.  Cancel closes the app.
@@ -259,7 +259,7 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Probes and saves with whatever options are given
+    ''' Shows a dialog and saves with whatever options are given
     ''' </summary>
     Private Sub SaveAs()
         Using dlg As New SaveFileDialog
@@ -279,7 +279,7 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Happens when the selected Make/Model/Year/Price of game is changed
+    ''' Happens when the selected Make/Model/Year/Price of car is changed
     ''' </summary>
     Private Sub lstCarsOnLot_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstCarsOnLot.SelectedIndexChanged
 
