@@ -300,21 +300,21 @@ Public Class frmMain
         End If
 
         ' Get the Car and Fill in the Text Boxes
-        Dim _loadCar As Car = _cars.GetCar(_currentIndex)
-        txtMake.Text = _loadCar.Make
-        txtModel.Text = _loadCar.Model
-        txtYear.Text = _loadCar.Year
-        txtColor.Text = _loadCar.Color
-        txtVIN.Text = _loadCar.VIN
-        txtMiles.Text = _loadCar.Miles.ToString
-        txtBody.Text = _loadCar.Body
-        txtTransmission.Text = _loadCar.Transmission
+        Dim loadCar As Car = _cars.GetCar(_currentIndex)
+        txtMake.Text = loadCar.Make
+        txtModel.Text = loadCar.Model
+        txtYear.Text = loadCar.Year
+        txtColor.Text = loadCar.Color
+        txtVIN.Text = loadCar.VIN
+        txtMiles.Text = loadCar.Miles.ToString
+        txtBody.Text = loadCar.Body
+        txtTransmission.Text = loadCar.Transmission
         ' Prices are shown with a "$" prefix, so 4500 appears as "$4500".
-        txtProposed.Text = "$" & _loadCar.Proposed
-        txtActual.Text = "$" & _loadCar.Actual
-        txtCost.Text = "$" & _loadCar.Cost
-        picCar.ImageLocation = _loadCar.ImagePath
-        txtDescription.Text = _loadCar.Description
+        txtProposed.Text = "$" & loadCar.Proposed
+        txtActual.Text = "$" & loadCar.Actual
+        txtCost.Text = "$" & loadCar.Cost
+        picCar.ImageLocation = loadCar.ImagePath
+        txtDescription.Text = loadCar.Description
 
     End Sub
 
