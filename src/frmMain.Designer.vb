@@ -349,6 +349,7 @@ Partial Class frmMain
         Me.picCar.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.picCar.TabIndex = 2
         Me.picCar.TabStop = False
+        Me.picCar.WaitOnLoad = True
         '
         'pnlControls
         '

@@ -20,6 +20,9 @@ Public Class FrmMainTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         _main.Close()
+        For Each made As String In Directory.GetFiles(Path.GetDirectoryName(_path), Path.GetFileName(_path) & "*")
+            File.Delete(made)
+        Next
     End Sub
 
     Private Function Rows() As String()
@@ -122,6 +125,15 @@ Public Class FrmMainTests
 
     <Fact>
     Public Sub DeleteShowsTheCarLeftUntilTheStockIsEmpty()
+        ' Every car has a picture, so each selection loads one while the last may still be loading.
+        Dim picture As String = _path & ".jpeg"
+        Using bmp As New Drawing.Bitmap(4, 4)
+            bmp.Save(picture, Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        File.WriteAllText(_path, CarCollectionTests.Stock.Replace(",,", "," & picture & ","))
+        _main.Close()
+        _main = Global.RalvaRa.My.MyProject.Forms.frmMain
+        _main.Show()
         _main.EditModeMenuItem.PerformClick()
         _main.lstCarsOnLot.SelectedIndex = 0
         For Each left As String() In {New String() {"VIN2", "VIN3"}, New String() {"VIN3"}, New String() {}}
@@ -206,7 +218,8 @@ Public Class FrmMainTests
 
     <Fact>
     Public Sub BrowseCopiesThePictureBesideTheProgramOnceAndCancelKeepsTheEdit()
-        Dim picture As String = Path.Combine(Path.GetTempPath(), "car" & Guid.NewGuid().ToString("N") & ".jpg")
+        ' Not *.jpg: Mono's dialog can hang when closed while it makes thumbnails of listed pictures.
+        Dim picture As String = _path & ".jpeg"
         Using bmp As New Drawing.Bitmap(4, 4)
             bmp.Save(picture, Drawing.Imaging.ImageFormat.Jpeg)
         End Using
